@@ -1,0 +1,2 @@
+Public Class frmDatesearch
+End Class
