@@ -21,6 +21,7 @@ install_missing() {
 
 # The mail stand-in: smtp4dev on port 587 with STARTTLS; what it received is listed at $MAIL_API/api/messages.
 start_mail() {
+  curl -sf $MAIL_API/api/messages >/dev/null && return 0
   OPENSSL_CONF="$ROOT/stubs/openssl.cnf" "$TOOLS/smtp4dev" --smtpport=587 --imapport= --pop3port= --tlsmode=StartTls \
     --tlscertificate="$TOOLS/cert.pem" --tlscertificateprivatekey="$TOOLS/key.pem" --hostname=localhost \
     --urls=$MAIL_API --db= >"$TOOLS/smtp4dev.log" 2>&1 &
@@ -32,10 +33,12 @@ start_mail() {
 # An Xvfb of its own where no DISPLAY is set.
 start_display() {
   if [ -z "${DISPLAY:-}" ]; then
-    Xvfb :57 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+    local number; number=$(mktemp)
+    Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$number" >/dev/null 2>&1 &
     XVFB_PID=$!
-    export DISPLAY=:57
-    sleep 2
+    for _ in $(seq 40); do [ -s "$number" ] && break; sleep 0.25; done
+    export DISPLAY=:$(cat "$number")
+    rm -f "$number"
   fi
 }
 

@@ -1,0 +1,48 @@
+Public Class StartTests
+    <Fact>
+    Public Sub StartWithoutLicenceShowsLicenceAndEndsWhenItIsClosed()
+        ResetDatabase()
+        Assert.NotEqual(Get_Security(Sys_Security()), ReadSecurity())
+        Dim Shown As Form = Nothing
+        Run(Sub() Program.Main(), Sub(F)
+                                      Shown = F
+                                      F.Close()
+                                  End Sub)
+        Assert.IsType(Of LICENSE)(Shown)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(F) TypeOf F Is Mainform)
+    End Sub
+
+    <Fact>
+    Public Sub MainformShowsHomepageWithLoginRowAndGivesCompany()
+        ResetDatabase()
+        Sql("Update Login Set Company=@p0,Address1=@p1 Where ID=1", "Acme Hall", "1 Main Road")
+        Using M As New Mainform
+            M.Show()
+            Dim Home As Homepage = M.MdiChildren.OfType(Of Homepage).Single()
+            Assert.Equal("Acme Hall - 1 Main Road", Home.TitleStr.Text)
+            Assert.Equal("Acme Hall", M.Company)
+            M.CustomerMenu.PerformClick()
+            Assert.Single(M.MdiChildren.OfType(Of frmCustomer))
+            Run(Sub() M.FindDetailsMenu.PerformClick(), Sub(F)
+                                                      Assert.IsType(Of Dialog_Search)(F)
+                                                      F.DialogResult = DialogResult.Cancel
+                                                  End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchListsRowsStartingWithTypedTextAndFillsTheChoice()
+        ResetDatabase()
+        Sql("Insert Into Customer(Name,Gender) Values(@p0,@p1),(@p2,@p3)", "Asha", "Female", "Ravi", "Male")
+        Using D As New Dialog_Search
+            D.Show()
+            Run(Sub() ClickOn(D.SGender), Pick("Fe", Sub(S) Assert.Equal(1, S.DGV.Rows.Count)))
+            Assert.Equal("Female", D.Gendertxt.Text)
+            Run(Sub() ClickOn(D.SGender), Sub(F)
+                                              Assert.Equal(2, CType(F, frmSEARCH).DGV.Rows.Count)
+                                              Press(F, Keys.Escape)
+                                          End Sub)
+            Assert.Equal("Female", D.Gendertxt.Text)
+        End Using
+    End Sub
+End Class
