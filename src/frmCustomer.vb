@@ -7,7 +7,7 @@ Public Class frmCustomer
     ''' </summary>
     Private Sub key_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Nametxt.KeyDown, Fathernametxt.KeyDown, DoorNotxt.KeyDown, Streettxt.KeyDown, Citytxt.KeyDown, Districttxt.KeyDown, WardNotxt.KeyDown, Placetxt.KeyDown, BloodGrouptxt.KeyDown, Workstatustxt.KeyDown, MaritalStatustxt.KeyDown, Jobstatustxt.KeyDown, Physicalstatustxt.KeyDown, AadharNotxt.KeyDown, Phonetxt.KeyDown, AnnualIncometxt.KeyDown, Remarkstxt.KeyDown, Dateofbirthtxt.KeyDown, Gendertxt.KeyDown
 
-        If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
+        If e.KeyCode = Keys.Enter Then SelectNextControl(sender, True, True, True, True)
         If e.KeyCode = Keys.F5 Then
             Select Case CType(sender, TextBox).Name
 
@@ -277,7 +277,7 @@ Public Class frmCustomer
 
     Private Sub Phototxt_Click(sender As Object, e As EventArgs) Handles Phototxt.Click
         Dim F As New OpenFileDialog
-        F.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|Image Files -*.jpg;*.gif;*.bmp;*.png;"
+        F.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.gif;*.bmp;*.png;"
         ' ImageLocation previews the file, and Tag keeps the path for BTNSave to store.
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then Photo.ImageLocation = F.FileName : Photo.Tag = F.FileName
     End Sub
