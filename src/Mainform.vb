@@ -21,6 +21,10 @@ Public Class Mainform
 
     Private Sub FindDetailsMenu_Click(sender As Object, e As EventArgs) Handles FindDetailsMenu.Click
         Dim D As New Dialog_Search
-        D.ShowDialog(Me)
+        If D.ShowDialog(Me) = DialogResult.OK Then
+            Dim R As New frmReport
+            R.LoadReport(D)
+            ShowChild(R)
+        End If
     End Sub
 End Class

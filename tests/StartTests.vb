@@ -25,8 +25,9 @@ Public Class StartTests
             Assert.Single(M.MdiChildren.OfType(Of frmCustomer))
             Run(Sub() M.FindDetailsMenu.PerformClick(), Sub(F)
                                                       Assert.IsType(Of Dialog_Search)(F)
-                                                      F.DialogResult = DialogResult.Cancel
+                                                      ClickOn(CType(F, Dialog_Search).Label2)
                                                   End Sub)
+            Assert.Empty(M.MdiChildren.OfType(Of frmReport))
         End Using
     End Sub
 
