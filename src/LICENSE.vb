@@ -79,7 +79,7 @@ Public Class LICENSE
         MailSender = "licence@mailhost.example"
         oMailer.Credentials = New System.Net.NetworkCredential(AC_SENDER, "SMTP_PASSWORD")
         oMailer.Port = 587
-        oMailer.Host = "smtp.gmail.com"
+        oMailer.Host = If(ConfigurationManager.AppSettings("SmtpHost"), "smtp.gmail.com")
         oMailer.EnableSsl = True
         Try
             Dim Sendmail As New System.Net.Mail.MailMessage()

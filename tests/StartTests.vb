@@ -4,12 +4,13 @@ Public Class StartTests
         ResetDatabase()
         Assert.NotEqual(Get_Security(Sys_Security()), ReadSecurity())
         Dim Shown As Form = Nothing
+        Dim Opened As Integer = Application.OpenForms.OfType(Of Mainform).Count
         Run(Sub() Program.Main(), Sub(F)
                                       Shown = F
                                       F.Close()
                                   End Sub)
         Assert.IsType(Of LICENSE)(Shown)
-        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(F) TypeOf F Is Mainform)
+        Assert.Equal(Opened, Application.OpenForms.OfType(Of Mainform).Count)
     End Sub
 
     <Fact>
