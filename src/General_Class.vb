@@ -28,22 +28,20 @@ Public Module General_Class
         Return Cmd
     End Function
 
-    ''' <summary>The first column of the first row as text; "" where there is none or it is NULL.</summary>
-    Public Function SingleString(ByVal Query As String) As String
+    ''' <summary>The first column of the first row; Nothing where there is none or it is NULL.</summary>
+    Private Function Scalar(ByVal Query As String) As Object
         Using Con = Open()
             Dim Value As Object = Command(Con, Query, Nothing).ExecuteScalar()
-            If Value Is Nothing OrElse IsDBNull(Value) Then Return ""
-            Return CStr(Value)
+            Return If(IsDBNull(Value), Nothing, Value)
         End Using
     End Function
 
-    ''' <summary>The first column of the first row as a number; 0 where there is none or it is NULL.</summary>
+    Public Function SingleString(ByVal Query As String) As String
+        Return If(CStr(Scalar(Query)), "")
+    End Function
+
     Public Function SingleInteger(ByVal Query As String) As Integer
-        Using Con = Open()
-            Dim Value As Object = Command(Con, Query, Nothing).ExecuteScalar()
-            If Value Is Nothing OrElse IsDBNull(Value) Then Return 0
-            Return CInt(Value)
-        End Using
+        Return CInt(Scalar(Query))
     End Function
 
     ''' <summary>Runs a statement; on failure shows the database's error and gives False.</summary>
@@ -71,19 +69,15 @@ Public Module General_Class
 
     ''' <summary>
     ''' Stores the bytes of the file at FilePath into Column of the row of Table that Condition
-    ''' names. A file larger than MaxBytes is not stored.
+    ''' names. A file larger than MaxBytes is not stored. Mode is False at the only caller.
     ''' </summary>
-    Public Function WriteImage(ByVal FilePath As String, ByVal Column As String, ByVal Condition As String, ByVal Table As String, ByVal Mode As Boolean, ByVal MaxBytes As Long) As Boolean
+    Public Sub WriteImage(ByVal FilePath As String, ByVal Column As String, ByVal Condition As String, ByVal Table As String, ByVal Mode As Boolean, ByVal MaxBytes As Long)
         Dim Bytes As Byte() = IO.File.ReadAllBytes(FilePath)
-        If Bytes.Length > MaxBytes Then
-            MsgBox("Image size exceeds " & MaxBytes \ 1024 & " KB; it was not stored")
-            Return False
-        End If
+        If Bytes.Length > MaxBytes Then MsgBox("Image size exceeds " & MaxBytes \ 1024 & " KB; it was not stored") : Exit Sub
         Using Con = Open()
             Command(Con, "Update " & Table & " Set " & Column & "=@Image Where " & Condition, New Dictionary(Of String, Object) From {{"@Image", Bytes}}).ExecuteNonQuery()
         End Using
-        Return True
-    End Function
+    End Sub
 
     Public Function Get_Image(ByVal Bytes As Byte()) As Image
         Return Image.FromStream(New IO.MemoryStream(Bytes))
