@@ -9,7 +9,10 @@ install_missing() {
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb xauth
   fi
-  command -v curl >/dev/null || { apt-get update; DEBIAN_FRONTEND=noninteractive apt-get install -y curl; }
+  if ! command -v curl >/dev/null || ! command -v sqlite3 >/dev/null; then
+    apt-get update
+    DEBIAN_FRONTEND=noninteractive apt-get install -y curl sqlite3
+  fi
   mkdir -p "$TOOLS"
   [ -x "$TOOLS/smtp4dev" ] || dotnet tool install --tool-path "$TOOLS" Rnwood.Smtp4dev --version 3.15.0
   if [ ! -f "$TOOLS/cert.pem" ]; then

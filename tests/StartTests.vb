@@ -33,6 +33,15 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub FailedStatementShowsTheDatabaseErrorAndGivesFalse()
+        ResetDatabase()
+        Run(Sub() Assert.False(General_Class.Cmd_Execute("Insert Into Nowhere(ID) Values(1)")))
+        Assert.Contains("Nowhere", Assert.Single(Messages))
+        Run(Sub() Assert.True(General_Class.Cmd_Execute("Update Login Set Company=N'Acme' Where ID=1")))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub SearchListsRowsStartingWithTypedTextAndFillsTheChoice()
         ResetDatabase()
         Sql("Insert Into Customer(Name,Gender) Values(@p0,@p1),(@p2,@p3)", "Asha", "Female", "Ravi", "Male")
