@@ -10,14 +10,6 @@ Public NotInheritable Class StubFactory
         Return New StubConnection
     End Function
 
-    Public Overrides Function CreateCommand() As DbCommand
-        Return New StubCommand(New SqliteCommand)
-    End Function
-
-    Public Overrides Function CreateParameter() As DbParameter
-        Return New SqliteParameter
-    End Function
-
     Public Overrides Function CreateDataAdapter() As DbDataAdapter
         Return New StubDataAdapter
     End Function
