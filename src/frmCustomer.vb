@@ -125,7 +125,7 @@ Public Class frmCustomer
             Else
                 ' FamilyDetails is the summary that LoadRelation builds in
                 ' DGV.AccessibleDescription.
-                Result = General_Class.Cmd_Execute("Update Customer Set Name=N'" & Nametxt.Text.Replace("'", "''") & "',Phone=N'" & Phonetxt.Text.Replace("'", "''") & "',Fathername=N'" & Fathernametxt.Text.Replace("'", "''") & "',Dob=" & Dateofbirthtxt.AccessibleName & ",Gender=N'" & Gendertxt.Text.Replace("'", "''") & "',Bloodgroup=N'" & BloodGrouptxt.Text.Replace("'", "''") & "',DoorNo=N'" & DoorNotxt.Text.Replace("'", "''") & "',Street=N'" & Streettxt.Text.Replace("'", "''") & "',WardNo=N'" & WardNotxt.Text.Replace("'", "''") & "',Place=N'" & Placetxt.Text.Replace("'", "''") & "',City=N'" & Citytxt.Text.Replace("'", "''") & "',District=N'" & Districttxt.Text.Replace("'", "''") & "',AadharNo=N'" & AadharNotxt.Text.Replace("'", "''") & "',Maritalstatus=N'" & MaritalStatustxt.Text.Replace("'", "''") & "',WorkStatus=N'" & Workstatustxt.Text.Replace("'", "''") & "',Physicalstatus=N'" & Physicalstatustxt.Text.Replace("'", "''") & "',JobStatus=N'" & Jobstatustxt.Text.Replace("'", "''") & "',AnnualIncome=N'" & AnnualIncometxt.Text.Replace("'", "''") & "',Remarks=N'" & Remarkstxt.Text.Replace("'", "''") & "',FamilyDetails='" & DGV.AccessibleDescription.Replace("'", "''") & "' Where ID=N'" & Val(Nametxt.Tag) & "'")
+                Result = General_Class.Cmd_Execute("Update Customer Set Name=N'" & Nametxt.Text.Replace("'", "''") & "',Phone=N'" & Phonetxt.Text.Replace("'", "''") & "',Fathername=N'" & Fathernametxt.Text.Replace("'", "''") & "',Dob=" & Dateofbirthtxt.AccessibleName & ",Gender=N'" & Gendertxt.Text.Replace("'", "''") & "',Bloodgroup=N'" & BloodGrouptxt.Text.Replace("'", "''") & "',DoorNo=N'" & DoorNotxt.Text.Replace("'", "''") & "',Street=N'" & Streettxt.Text.Replace("'", "''") & "',WardNo=N'" & WardNotxt.Text.Replace("'", "''") & "',Place=N'" & Placetxt.Text.Replace("'", "''") & "',City=N'" & Citytxt.Text.Replace("'", "''") & "',District=N'" & Districttxt.Text.Replace("'", "''") & "',AadharNo=N'" & AadharNotxt.Text.Replace("'", "''") & "',Maritalstatus=N'" & MaritalStatustxt.Text.Replace("'", "''") & "',WorkStatus=N'" & Workstatustxt.Text.Replace("'", "''") & "',Physicalstatus=N'" & Physicalstatustxt.Text.Replace("'", "''") & "',JobStatus=N'" & Jobstatustxt.Text.Replace("'", "''") & "',AnnualIncome=N'" & AnnualIncometxt.Text.Replace("'", "''") & "',Remarks=N'" & Remarkstxt.Text.Replace("'", "''") & "',FamilyDetails=N'" & DGV.AccessibleDescription.Replace("'", "''") & "' Where ID=N'" & Val(Nametxt.Tag) & "'")
             End If
             If Result Then
 
@@ -139,7 +139,7 @@ Public Class frmCustomer
                 MsgBox("Stored Successfully")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -140,6 +140,17 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub SaveShowsTheErrorWhereThePhotoCannotBeRead()
+        Dim File As String = MakePicture(16)
+        C.Nametxt.Text = "Asha"
+        Run(Sub() ClickOn(C.Phototxt), ChooseFile(File))
+        IO.File.Delete(File)
+        Save()
+        Assert.Contains(File, Assert.Single(Messages))
+        Assert.Equal("Asha", C.Nametxt.Text)
+    End Sub
+
+    <Fact>
     Public Sub PhotoOverTheSizeLimitIsNotStored()
         C.Nametxt.Text = "Asha"
         Run(Sub() ClickOn(C.Phototxt), ChooseFile(MakePicture(500)))
