@@ -256,10 +256,9 @@ Public Class frmCustomer
         Try
             DGV.AccessibleDescription = ""
             DGV.Rows.Clear()
-            ' DATEDIFF with YEAR counts calendar-year boundaries crossed. Before the birthday in
-            ' the current year, Age shows one more than the completed years. A null Dob gives a
-            ' null Age.
-            Dim DT As DataTable = General_Class.Get_Datatable("select RelationID as ID,(Select Name from Customer Where R.RelationID=ID) as Name,Relationship,(Select DATEDIFF (YEAR ,Dob,GETDATE()) from Customer Where R.RelationID=ID) as Age,(Select Gender from Customer Where R.RelationID=ID) as Gender from Relationship R Where Customer='" & Val(Nametxt.Tag) & "'")
+            ' DATEDIFF with YEAR counts calendar-year boundaries crossed, so one year is taken off
+            ' before the birthday in the current year. A null Dob gives a null Age.
+            Dim DT As DataTable = General_Class.Get_Datatable("select RelationID as ID,(Select Name from Customer Where R.RelationID=ID) as Name,Relationship,(Select DATEDIFF (YEAR ,Dob,GETDATE())-CASE WHEN DATEADD(YEAR,DATEDIFF(YEAR,Dob,GETDATE()),Dob)>GETDATE() THEN 1 ELSE 0 END from Customer Where R.RelationID=ID) as Age,(Select Gender from Customer Where R.RelationID=ID) as Gender from Relationship R Where Customer='" & Val(Nametxt.Tag) & "'")
             For K As Integer = 0 To DT.Rows.Count - 1
                 ' Indexing by K works because the grid was just cleared and has no new-row
                 ' placeholder (AllowUserToAddRows is False).

@@ -196,15 +196,15 @@ Public Class StubCommand
         Code = Regex.Replace(Code, "\bGETDATE\s*\(\s*\)", "datetime('now','localtime')", RegexOptions.IgnoreCase)
         Code = Regex.Replace(Code, "\w+\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)", "INTEGER", RegexOptions.IgnoreCase)
         Code = Regex.Replace(Code, "\(\s*max\s*\)", "", RegexOptions.IgnoreCase)
-        Code = DateDiffYears(Code)
+        Code = YearFunctions(Code)
         Dim Top As Match = Regex.Match(Code, "\bTop\s*\(\s*(\d+)\s*\)", RegexOptions.IgnoreCase)
         If Top.Success Then Code = Code.Remove(Top.Index, Top.Length).TrimEnd() & " LIMIT " & Top.Groups(1).Value
         Return Regex.Replace(Code, "\x01(\d+)\x02", Function(M) Literals(CInt(M.Groups(1).Value)))
     End Function
 
-    ''' <summary>DATEDIFF(YEAR, a, b): the calendar years between a and b.</summary>
-    Private Shared Function DateDiffYears(ByVal Code As String) As String
-        Dim Start As Match = Regex.Match(Code, "\bDATEDIFF\s*\(\s*YEAR\s*,", RegexOptions.IgnoreCase)
+    ''' <summary>DATEDIFF(YEAR, a, b): the calendar years between a and b; DATEADD(YEAR, n, d): d moved by n years.</summary>
+    Private Shared Function YearFunctions(ByVal Code As String) As String
+        Dim Start As Match = Regex.Match(Code, "\bDATE(DIFF|ADD)\s*\(\s*YEAR\s*,", RegexOptions.IgnoreCase)
         While Start.Success
             Dim Depth As Integer = 0, Comma As Integer = -1, Pos As Integer = Start.Index + Start.Length
             Do
@@ -217,8 +217,12 @@ Public Class StubCommand
             Loop Until Depth < 0
             Dim FromDate As String = Code.Substring(Start.Index + Start.Length, Comma - Start.Index - Start.Length)
             Dim ToDate As String = Code.Substring(Comma + 1, Pos - Comma - 2)
-            Code = Code.Substring(0, Start.Index) & "(CAST(strftime('%Y'," & ToDate & ") AS INTEGER)-CAST(strftime('%Y'," & FromDate & ") AS INTEGER))" & Code.Substring(Pos)
-            Start = Regex.Match(Code, "\bDATEDIFF\s*\(\s*YEAR\s*,", RegexOptions.IgnoreCase)
+            If Start.Groups(1).Value.ToUpper() = "ADD" Then
+                Code = Code.Substring(0, Start.Index) & "date(" & ToDate & ",(" & FromDate & ")||' years')" & Code.Substring(Pos)
+            Else
+                Code = Code.Substring(0, Start.Index) & "(CAST(strftime('%Y'," & ToDate & ") AS INTEGER)-CAST(strftime('%Y'," & FromDate & ") AS INTEGER))" & Code.Substring(Pos)
+            End If
+            Start = Regex.Match(Code, "\bDATE(DIFF|ADD)\s*\(\s*YEAR\s*,", RegexOptions.IgnoreCase)
         End While
         Return Code
     End Function

@@ -199,7 +199,7 @@ Public Class CustomerTests
     Public Sub FamilyDetailsRefusesUnsavedSelfAndRepeatedPairs()
         Run(Sub() ClickOn(C.AddFamilyDetailstxt))
         Assert.Equal({"Save Current Record And Update Family"}, Messages)
-        AddCustomer("Ravi", New Date(1960, 1, 2), "Male")
+        AddCustomer("Ravi", New Date(1960, 1, 1), "Male")
         AddCustomer("Asha")
         Load("Asha")
         Run(Sub() ClickOn(C.AddFamilyDetailstxt), Pick("Asha"))

@@ -1,6 +1,8 @@
 Public Class FindDetailsTests
     Implements IDisposable
     Private ReadOnly Main As New Mainform
+    ''' <summary>Asha's completed years: she was born on 5 March 1990.</summary>
+    Private ReadOnly AshaAge As Integer = Today.Year - 1990 - If(Today < New Date(Today.Year, 3, 5), 1, 0)
 
     Public Sub New()
         ResetDatabase()
@@ -38,17 +40,16 @@ Public Class FindDetailsTests
         Dim Row As DataSet1.CustomerRow = View.DS.Customer(0)
         Assert.Equal("Acme Hall", View.Text)
         Assert.Same(View.DS.Customer, View.DGV.DataSource)
-        Assert.Equal({"Acme Hall", "1 Main Road", "Springfield", "05/03/1990", CStr(Today.Year - 1990), "7, Temple St, 3, Madurai, Madurai", "Ravi-(F) ", "12000"},
+        Assert.Equal({"Acme Hall", "1 Main Road", "Springfield", "05/03/1990", CStr(AshaAge), "7, Temple St, 3, Madurai, Madurai", "Ravi-(F) ", "12000"},
                      {Row.Companyname, Row.Address1, Row.Address2, Row.DOB, Row.Age, Row.Address, Row.Family, Row.AnnualIncome})
         Assert.Equal(1L, Row.IDNo)
     End Sub
 
     <Fact>
     Public Sub AgeRangeKeepsTheAgesWithinIt()
-        Dim Age As Integer = Today.Year - 1990
         Assert.Equal({"Asha"}, Report(Sub(D)
-                                          D.Agefromtxt.Text = CStr(Age)
-                                          D.AgeTOtxt.Text = CStr(Age + 1)
+                                          D.Agefromtxt.Text = CStr(AshaAge)
+                                          D.AgeTOtxt.Text = CStr(AshaAge + 1)
                                       End Sub))
     End Sub
 
