@@ -4,12 +4,10 @@ Public Class Dialog_Search
         RoundShape(cp, 48)
     End Sub
     Private Sub Report_Click(sender As Object, e As System.EventArgs) Handles SIDtxt.Click, SWork.Click, SWard.Click, SStreet.Click, SGender.Click, SFather.Click, SDiablity.Click, SBlood.Click
-        Dim Query As String = CStr(sender.Tag)
         Dim [Nameof] As String = CStr(sender.Name)
         Dim S As New frmSEARCH
-        S.Query = Query
-        Dim DR As DialogResult = S.ShowDialog
-        If DR = Windows.Forms.DialogResult.OK Then
+        S.Query = CStr(sender.Tag)
+        If S.ShowDialog = Windows.Forms.DialogResult.OK Then
             If [Nameof] = SIDtxt.Name Then
                 Me.IDtxt.Text = S.Quota
                 Me.IDtxt.Focus()

@@ -62,16 +62,16 @@ Public Class frmCustomer
     Private Sub key_Enter(sender As Object, e As System.EventArgs) Handles Nametxt.Enter, Fathernametxt.Enter, DoorNotxt.Enter, Streettxt.Enter, Citytxt.Enter, Districttxt.Enter, WardNotxt.Enter, Placetxt.Enter, BloodGrouptxt.Enter, Workstatustxt.Enter, MaritalStatustxt.Enter, Jobstatustxt.Enter, Physicalstatustxt.Enter, AadharNotxt.Enter, Phonetxt.Enter, AnnualIncometxt.Enter, Remarkstxt.Enter, Dateofbirthtxt.Enter, Gendertxt.Enter
 
         Try
-            CType(sender, Object).Backcolor = Color.Orange
-            CType(sender, Object).Forecolor = Color.White
+            sender.Backcolor = Color.Orange
+            sender.Forecolor = Color.White
         Catch ex As Exception
 
         End Try
     End Sub
     Private Sub key_Leave(sender As Object, e As System.EventArgs) Handles Nametxt.Leave, Fathernametxt.Leave, DoorNotxt.Leave, Streettxt.Leave, Citytxt.Leave, Districttxt.Leave, WardNotxt.Leave, Placetxt.Leave, BloodGrouptxt.Leave, Workstatustxt.Leave, MaritalStatustxt.Leave, Jobstatustxt.Leave, Physicalstatustxt.Leave, AadharNotxt.Leave, Phonetxt.Leave, AnnualIncometxt.Leave, Remarkstxt.Leave, Dateofbirthtxt.Leave, Gendertxt.Leave
         Try
-            CType(sender, Object).ForeColor = Color.Black
-            CType(sender, Object).Backcolor = Color.White
+            sender.ForeColor = Color.Black
+            sender.Backcolor = Color.White
         Catch ex As Exception
 
         End Try
@@ -210,8 +210,7 @@ Public Class frmCustomer
             ' for New.
             If Val(Nametxt.Tag) <> 0 Then
                 If MsgBox("Confirm To Delete " & Nametxt.Text & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    Dim Result As Boolean = General_Class.Cmd_Execute("Delete from Customer Where ID='" & Val(Nametxt.Tag) & "'")
-                    If Result Then
+                    If General_Class.Cmd_Execute("Delete from Customer Where ID='" & Val(Nametxt.Tag) & "'") Then
                         BTN_New_Click(sender, e)
                     End If
                 End If
@@ -244,7 +243,7 @@ Public Class frmCustomer
             If General_Class.SingleInteger("Select RelationID from Relationship Where Customer='" & Val(Nametxt.Tag) & "' And RelationID='" & Val(F.QuotaID) & "'") = Val(F.QuotaID) Then MsgBox("Already Exist") : Exit Sub
             Dim G As New frmSEARCH With {.Query = "Select 0 as ID,Data as Relationship from ( Select 'Son' as Data Union All Select 'Daughter' as Relationship Union All Select 'Father' as Relationship Union All Select 'Mother' as Relationship Union All Select 'Husband' as Relationship Union All Select 'Wife' as Relationship)T Where Data Like '#values#%'"}
             If G.ShowDialog = Windows.Forms.DialogResult.OK Then
-                If General_Class.Cmd_Execute("Insert Into Relationship(Customer,RelationID,Relationship)Values('" & Val(Nametxt.Tag) & "','" & Val(F.QuotaID) & "',N'" & CStr(G.Quota).Replace("'", "''") & "')") Then LoadRelation()
+                If General_Class.Cmd_Execute("Insert Into Relationship(Customer,RelationID,Relationship)Values('" & Val(Nametxt.Tag) & "','" & Val(F.QuotaID) & "',N'" & G.Quota.Replace("'", "''") & "')") Then LoadRelation()
             End If
         End If
     End Sub
