@@ -53,7 +53,7 @@ Public Class LICENSE
         End Try
     End Sub
     Private Sub BTN_EMAIL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_send_license_via_internet.Click
-        Dim ST As String = General()
+        Dim ST As String = MissingDetails()
         If ST <> "" Then
 
         Else
@@ -70,11 +70,10 @@ Public Class LICENSE
         End If
     End Sub
     Private Sub BW1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BW1.DoWork
-        AddSubGrid(e.Argument)
+        SendLicenceMail(e.Argument)
     End Sub
-    Private Sub AddSubGrid(ByVal Value As String)
+    Private Sub SendLicenceMail(ByVal Value As String)
         Dim MailSender As String
-        Dim PA As String = PathInfo
         Dim oMailer As New SmtpClient()
         MailSender = "licence@mailhost.example"
         oMailer.Credentials = New System.Net.NetworkCredential(AC_SENDER, "SMTP_PASSWORD")
@@ -137,7 +136,7 @@ Public Class LICENSE
     ''' nothing is missing or the missing value was just saved, otherwise shows and returns a
     ''' message.
     ''' </summary>
-    Public Function General() As String
+    Public Function MissingDetails() As String
         Dim VALUE As String = ""
         If LCompany.Text = "" Then
             VALUE = "Company ;"
@@ -178,7 +177,7 @@ Public Class LICENSE
     Public Sub Update_Data()
     End Sub
     Private Sub LICENSE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' All three fields come from row id=1, the same row General updates.
+        ' All three fields come from row id=1, the same row MissingDetails updates.
         LCompany.Text = SingleString("Select Name from Master_company Where id=1")
         LCity.Text = SingleString("Select City from Master_company Where id=1")
         LPhone.Text = SingleString("Select Mobile1 from Master_company Where id=1")

@@ -41,14 +41,14 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
-    Public Sub GeneralAsksForWhatIsMissingOneFieldAtATime()
+    Public Sub MissingDetailsAsksForWhatIsMissingOneFieldAtATime()
         OnLicence(Sub(L)
-                      Run(Sub() Assert.Equal("Company ;", L.General()))
+                      Run(Sub() Assert.Equal("Company ;", L.MissingDetails()))
                       Assert.Equal({"Company ;"}, Messages)
                       L.LCompany.Text = "Acme Hall"
-                      Run(Sub() Assert.Equal("", L.General()), Type("Madurai"))
-                      Run(Sub() Assert.Equal("Mobile ", L.General()), Type("98765"))
-                      Run(Sub() Assert.Equal("", L.General()), Type("9876543210"))
+                      Run(Sub() Assert.Equal("", L.MissingDetails()), Type("Madurai"))
+                      Run(Sub() Assert.Equal("Mobile ", L.MissingDetails()), Type("98765"))
+                      Run(Sub() Assert.Equal("", L.MissingDetails()), Type("9876543210"))
                   End Sub)
         Dim Row As DataRow = Sql("Select City,Mobile1 from Master_company Where id=1").Rows(0)
         Assert.Equal({"Madurai", "9876543210"}, {Row("City"), Row("Mobile1")})
