@@ -9,28 +9,28 @@ Public Class Dialog_Search
         S.Query = CStr(sender.Tag)
         If S.ShowDialog = Windows.Forms.DialogResult.OK Then
             If [Nameof] = SIDtxt.Name Then
-                Me.IDtxt.Text = S.Quota
+                Me.IDtxt.Text = S.SelectedValue
                 Me.IDtxt.Focus()
             ElseIf [Nameof] = SGender.Name Then
-                Me.Gendertxt.Text = S.Quota
+                Me.Gendertxt.Text = S.SelectedValue
                 Me.Gendertxt.Focus()
             ElseIf [Nameof] = SWard.Name Then
-                Me.Wardtxt.Text = S.Quota
+                Me.Wardtxt.Text = S.SelectedValue
                 Me.Wardtxt.Focus()
             ElseIf [Nameof] = SStreet.Name Then
-                Me.Streettxt.Text = S.Quota
+                Me.Streettxt.Text = S.SelectedValue
                 Me.Streettxt.Focus()
             ElseIf [Nameof] = SDiablity.Name Then
-                Me.Disabilitytxt.Text = S.Quota
+                Me.Disabilitytxt.Text = S.SelectedValue
                 Me.Disabilitytxt.Focus()
             ElseIf [Nameof] = SFather.Name Then
-                Me.Fathertxt.Text = S.Quota
+                Me.Fathertxt.Text = S.SelectedValue
                 Me.Fathertxt.Focus()
             ElseIf [Nameof] = SWork.Name Then
-                Me.Workstatustxt.Text = S.Quota
+                Me.Workstatustxt.Text = S.SelectedValue
                 Me.Workstatustxt.Focus()
             ElseIf [Nameof] = SBlood.Name Then
-                Me.Bloodgrouptxt.Text = S.Quota
+                Me.Bloodgrouptxt.Text = S.SelectedValue
                 Me.Bloodgrouptxt.Focus()
             End If
         End If

@@ -15,29 +15,29 @@ Public Class frmCustomer
                     ' In a UNION the column name comes from the first branch only, so the later
                     ' aliases have no effect. The outer select relies on the name Data.
                     Dim F As New frmSEARCH With {.Query = "Select 0 as Id,Data from (Select 'Male' as Data Union All Select 'Female' as Gender)T "}
-                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.Quota
+                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.SelectedValue
 
 
                 Case BloodGrouptxt.Name
                     Dim F As New frmSEARCH With {.Query = "Select 0 as Id,Data from (Select 'A+' as Data Union All Select 'B+' as Gender Union All Select 'AB+' as Gender Union All Select 'O+' as Gender Union All Select 'A-' as Gender Union All Select 'B-' as Gender Union All Select 'AB-' as Gender Union All Select 'O-' as Gender)T Where Data Like '#values#%' "}
-                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.Quota
+                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.SelectedValue
 
                 Case Workstatustxt.Name
                     Dim F As New frmSEARCH With {.Query = "Select 0 as Id,Data from (Select 'Government Job' as Data Union All Select 'Private Job' as BloodGroup Union All Select 'Foreign Job' as BloodGroup Union All Select 'Own Business' as BloodGroup Union All Select 'Student' as BloodGroup )T Where Data Like '#values#%' "}
-                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.Quota
+                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.SelectedValue
 
 
                 Case Jobstatustxt.Name
                     Dim F As New frmSEARCH With {.Query = "Select 0 as Id,Data from (Select  Distinct(Jobstatus) as Data from Customer)T Where Data Like '%#values#%'"}
-                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.Quota
+                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.SelectedValue
 
                 Case Physicalstatustxt.Name
                     Dim F As New frmSEARCH With {.Query = "Select 0 as Id,Data from (Select 'Yes' as Data Union All Select 'No' as Gender)T "}
-                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.Quota
+                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.SelectedValue
 
                 Case MaritalStatustxt.Name
                     Dim F As New frmSEARCH With {.Query = "Select 0 as Id,Data from (Select 'Yes' as Data Union All Select 'No' as Gender)T "}
-                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.Quota
+                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.SelectedValue
 
                 ' Text shows the date as dd/MM/yyyy for the user. Tag keeps MM/dd/yyyy, and that
                 ' is what BTNSave writes into SQL. The fifth of March shows as 05/03 but is stored
@@ -50,7 +50,7 @@ Public Class frmCustomer
                 ' City. Renaming a text box changes the column it searches.
                 Case Else
                     Dim F As New frmSEARCH With {.Query = "Select 0 as Id,Data from (Select  Distinct(" & CType(sender, TextBox).Name.Replace("txt", "") & ") as Data from Customer)T Where Data Like '%#values#%'"}
-                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.Quota
+                    If F.ShowDialog = Windows.Forms.DialogResult.OK Then CType(sender, TextBox).Text = F.SelectedValue
 
             End Select
         End If
@@ -170,7 +170,7 @@ Public Class frmCustomer
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim DT As New DataTable
             ' Rows(0) assumes the chosen ID still matches a row.
-            DT = General_Class.Get_Datatable("Select ID,IDNo,[Date]	,[Parent]	,[Name]	,[Phone]	,[Fathername]	,[Dob]	,[Gender]	,[Bloodgroup]	,[DoorNo]	,[Street]	,[WardNo]	,[Place]	,[City]	,[District]	,[AadharNo]	,[Maritalstatus]	,[WorkStatus]	,[Physicalstatus]	,[JobStatus]	,[AnnualIncome]	,[Remarks]	,[Photo] from Customer Where ID='" & Val(F.QuotaID) & "'")
+            DT = General_Class.Get_Datatable("Select ID,IDNo,[Date]	,[Parent]	,[Name]	,[Phone]	,[Fathername]	,[Dob]	,[Gender]	,[Bloodgroup]	,[DoorNo]	,[Street]	,[WardNo]	,[Place]	,[City]	,[District]	,[AadharNo]	,[Maritalstatus]	,[WorkStatus]	,[Physicalstatus]	,[JobStatus]	,[AnnualIncome]	,[Remarks]	,[Photo] from Customer Where ID='" & Val(F.SelectedID) & "'")
             Nametxt.Tag = Val(DT.Rows(0)("ID"))
             IDNotxt.Text = Val(DT.Rows(0)("IDNo"))
             Nametxt.Text = DT.Rows(0)("Name")
@@ -237,13 +237,13 @@ Public Class frmCustomer
         Dim F As New frmSEARCH With {.Query = " Select Top(50) ID,Name,Fathername,Phone From Customer where Name Like '#values#%'   "}
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' A person cannot be linked to themselves.
-            If Val(Nametxt.Tag) = Val(F.QuotaID) Then MsgBox("Not Allowed To Store Current Record ") : Exit Sub
+            If Val(Nametxt.Tag) = Val(F.SelectedID) Then MsgBox("Not Allowed To Store Current Record ") : Exit Sub
             ' If the lookup returns the chosen ID, the pair already exists. Only the direction
             ' Customer to RelationID is checked and stored.
-            If General_Class.SingleInteger("Select RelationID from Relationship Where Customer='" & Val(Nametxt.Tag) & "' And RelationID='" & Val(F.QuotaID) & "'") = Val(F.QuotaID) Then MsgBox("Already Exist") : Exit Sub
+            If General_Class.SingleInteger("Select RelationID from Relationship Where Customer='" & Val(Nametxt.Tag) & "' And RelationID='" & Val(F.SelectedID) & "'") = Val(F.SelectedID) Then MsgBox("Already Exist") : Exit Sub
             Dim G As New frmSEARCH With {.Query = "Select 0 as ID,Data as Relationship from ( Select 'Son' as Data Union All Select 'Daughter' as Relationship Union All Select 'Father' as Relationship Union All Select 'Mother' as Relationship Union All Select 'Husband' as Relationship Union All Select 'Wife' as Relationship)T Where Data Like '#values#%'"}
             If G.ShowDialog = Windows.Forms.DialogResult.OK Then
-                If General_Class.Cmd_Execute("Insert Into Relationship(Customer,RelationID,Relationship)Values('" & Val(Nametxt.Tag) & "','" & Val(F.QuotaID) & "',N'" & G.Quota.Replace("'", "''") & "')") Then LoadRelation()
+                If General_Class.Cmd_Execute("Insert Into Relationship(Customer,RelationID,Relationship)Values('" & Val(Nametxt.Tag) & "','" & Val(F.SelectedID) & "',N'" & G.SelectedValue.Replace("'", "''") & "')") Then LoadRelation()
             End If
         End If
     End Sub

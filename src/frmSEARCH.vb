@@ -1,11 +1,11 @@
 ''' <summary>
 ''' Lists the rows of Query, where each #values# stands for the text typed so far. The chosen
-''' row gives QuotaID (its first column) and Quota (its second).
+''' row gives SelectedID (its first column) and SelectedValue (its second).
 ''' </summary>
 Public Class frmSEARCH
     Public Query As String = ""
-    Public Quota As String = ""
-    Public QuotaID As String = ""
+    Public SelectedValue As String = ""
+    Public SelectedID As String = ""
 
     Private Sub frmSEARCH_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Valuetxt_TextChanged(sender, e)
@@ -26,8 +26,8 @@ Public Class frmSEARCH
 
     Private Sub Choose()
         If DGV.CurrentRow Is Nothing Then Exit Sub
-        QuotaID = Convert.ToString(DGV.CurrentRow.Cells(0).Value)
-        Quota = Convert.ToString(DGV.CurrentRow.Cells(1).Value)
+        SelectedID = Convert.ToString(DGV.CurrentRow.Cells(0).Value)
+        SelectedValue = Convert.ToString(DGV.CurrentRow.Cells(1).Value)
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 End Class
