@@ -53,8 +53,7 @@ Public Class LICENSE
         End Try
     End Sub
     Private Sub BTN_EMAIL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_send_license_via_internet.Click
-        Dim ST As String = MissingDetails()
-        If ST <> "" Then
+        If MissingDetails() <> "" Then
 
         Else
             ' Reset so the progress label counts from 1 on each send.
